@@ -42,6 +42,7 @@ Partial Class MoreUtilities
         Me.Label5 = New System.Windows.Forms.Label()
         Me.BtWinMend = New System.Windows.Forms.Button()
         Me.Label6 = New System.Windows.Forms.Label()
+        Me.LinkLabel1 = New System.Windows.Forms.LinkLabel()
         Me.SuspendLayout()
         '
         'BtMain
@@ -254,12 +255,24 @@ Partial Class MoreUtilities
         Me.Label6.TabIndex = 21
         Me.Label6.Text = "Protect Files" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "and Folders:"
         '
+        'LinkLabel1
+        '
+        Me.LinkLabel1.AutoSize = True
+        Me.LinkLabel1.LinkColor = System.Drawing.Color.Cyan
+        Me.LinkLabel1.Location = New System.Drawing.Point(426, 189)
+        Me.LinkLabel1.Name = "LinkLabel1"
+        Me.LinkLabel1.Size = New System.Drawing.Size(36, 20)
+        Me.LinkLabel1.TabIndex = 21
+        Me.LinkLabel1.TabStop = True
+        Me.LinkLabel1.Text = "Info"
+        '
         'MoreUtilities
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(9.0!, 20.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Black
         Me.ClientSize = New System.Drawing.Size(744, 481)
+        Me.Controls.Add(Me.LinkLabel1)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.BtWinMend)
         Me.Controls.Add(Me.Label5)
@@ -311,4 +324,5 @@ Partial Class MoreUtilities
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents BtWinMend As System.Windows.Forms.Button
     Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
 End Class

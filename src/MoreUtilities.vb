@@ -436,4 +436,8 @@ Public Class MoreUtilities
             MsgBox("Program is either not installed or is installed in the wrong location." & vbCrLf & "View the 'Program List' page for program information and download.", MsgBoxStyle.Exclamation, "AZFL+ cannot find DotNet")
         End If
     End Sub
+
+    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        InfoWhatInStartup.Show()
+    End Sub
 End Class

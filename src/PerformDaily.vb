@@ -79,7 +79,7 @@ Public Class PerformDaily
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        InfoMalware.Show()
+        InfoZAM.Show()
     End Sub
 
 

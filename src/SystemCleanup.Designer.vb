@@ -29,6 +29,7 @@ Partial Class SystemCleanup
         Me.BtWise = New System.Windows.Forms.Button()
         Me.BtMain = New System.Windows.Forms.Button()
         Me.LinkLabel1 = New System.Windows.Forms.LinkLabel()
+        Me.LinkLabel2 = New System.Windows.Forms.LinkLabel()
         Me.SuspendLayout()
         '
         'BtDecrapifier
@@ -102,12 +103,24 @@ Partial Class SystemCleanup
         Me.LinkLabel1.TabStop = True
         Me.LinkLabel1.Text = "Are you cleaning the registry?  Please read this."
         '
+        'LinkLabel2
+        '
+        Me.LinkLabel2.AutoSize = True
+        Me.LinkLabel2.LinkColor = System.Drawing.Color.Cyan
+        Me.LinkLabel2.Location = New System.Drawing.Point(354, 277)
+        Me.LinkLabel2.Name = "LinkLabel2"
+        Me.LinkLabel2.Size = New System.Drawing.Size(36, 20)
+        Me.LinkLabel2.TabIndex = 8
+        Me.LinkLabel2.TabStop = True
+        Me.LinkLabel2.Text = "Info"
+        '
         'SystemCleanup
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(9.0!, 20.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Black
         Me.ClientSize = New System.Drawing.Size(744, 481)
+        Me.Controls.Add(Me.LinkLabel2)
         Me.Controls.Add(Me.LinkLabel1)
         Me.Controls.Add(Me.BtMain)
         Me.Controls.Add(Me.BtWise)
@@ -133,4 +146,5 @@ Partial Class SystemCleanup
     Friend WithEvents BtWise As System.Windows.Forms.Button
     Friend WithEvents BtMain As System.Windows.Forms.Button
     Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
 End Class

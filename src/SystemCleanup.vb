@@ -95,6 +95,13 @@ Public Class SystemCleanup
         InfoCleaningRegistry.Show()
     End Sub
 
+    ''' <summary>
+    ''' This form stays open behind InfoWiseDiskCleaner.
+    ''' </summary>
+    Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+        InfoWiseDiskCleaner.Show()
+    End Sub
+
 #End Region
 
 End Class

@@ -1,0 +1,103 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FirewallTest
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FirewallTest))
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.LinkLabel1 = New System.Windows.Forms.LinkLabel()
+        Me.BtBack = New System.Windows.Forms.Button()
+        Me.BtMain = New System.Windows.Forms.Button()
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(38, 60)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(636, 60)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "ShieldsUP! checks which ports of your computer can be seen from the Internet." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "A firewall that works well hides them all."
+        '
+        'LinkLabel1
+        '
+        Me.LinkLabel1.AutoSize = True
+        Me.LinkLabel1.LinkColor = System.Drawing.Color.Cyan
+        Me.LinkLabel1.Location = New System.Drawing.Point(304, 180)
+        Me.LinkLabel1.Name = "LinkLabel1"
+        Me.LinkLabel1.Size = New System.Drawing.Size(136, 20)
+        Me.LinkLabel1.TabIndex = 1
+        Me.LinkLabel1.TabStop = True
+        Me.LinkLabel1.Text = "ShieldsUP! (GRC)"
+        '
+        'BtBack
+        '
+        Me.BtBack.BackColor = System.Drawing.Color.DodgerBlue
+        Me.BtBack.Font = New System.Drawing.Font("Book Antiqua", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BtBack.ForeColor = System.Drawing.Color.Black
+        Me.BtBack.Location = New System.Drawing.Point(2, 443)
+        Me.BtBack.Name = "BtBack"
+        Me.BtBack.Size = New System.Drawing.Size(100, 35)
+        Me.BtBack.TabIndex = 2
+        Me.BtBack.Text = "Back"
+        Me.BtBack.UseVisualStyleBackColor = False
+        '
+        'BtMain
+        '
+        Me.BtMain.BackColor = System.Drawing.Color.DodgerBlue
+        Me.BtMain.Font = New System.Drawing.Font("Book Antiqua", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BtMain.ForeColor = System.Drawing.Color.Black
+        Me.BtMain.Location = New System.Drawing.Point(619, 443)
+        Me.BtMain.Name = "BtMain"
+        Me.BtMain.Size = New System.Drawing.Size(122, 35)
+        Me.BtMain.TabIndex = 3
+        Me.BtMain.Text = "Main Console"
+        Me.BtMain.UseVisualStyleBackColor = False
+        '
+        'FirewallTest
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(9.0!, 20.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.Black
+        Me.ClientSize = New System.Drawing.Size(744, 481)
+        Me.Controls.Add(Me.BtMain)
+        Me.Controls.Add(Me.BtBack)
+        Me.Controls.Add(Me.LinkLabel1)
+        Me.Controls.Add(Me.Label1)
+        Me.Font = New System.Drawing.Font("Book Antiqua", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ForeColor = System.Drawing.Color.White
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Margin = New System.Windows.Forms.Padding(4, 5, 4, 5)
+        Me.MaximizeBox = False
+        Me.Name = "FirewallTest"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Test your Firewall"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents BtBack As System.Windows.Forms.Button
+    Friend WithEvents BtMain As System.Windows.Forms.Button
+End Class
