@@ -45,9 +45,9 @@ Partial Class Backup
         Me.BtMacrium.BackColor = System.Drawing.Color.DodgerBlue
         Me.BtMacrium.Font = New System.Drawing.Font("Book Antiqua", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BtMacrium.ForeColor = System.Drawing.Color.Black
-        Me.BtMacrium.Location = New System.Drawing.Point(297, 215)
+        Me.BtMacrium.Location = New System.Drawing.Point(291, 215)
         Me.BtMacrium.Name = "BtMacrium"
-        Me.BtMacrium.Size = New System.Drawing.Size(150, 57)
+        Me.BtMacrium.Size = New System.Drawing.Size(163, 57)
         Me.BtMacrium.TabIndex = 1
         Me.BtMacrium.Text = "Macrium Reflect"
         Me.BtMacrium.UseVisualStyleBackColor = False

@@ -262,7 +262,7 @@ Partial Class MoreUtilities
         Me.LinkLabel1.Location = New System.Drawing.Point(426, 189)
         Me.LinkLabel1.Name = "LinkLabel1"
         Me.LinkLabel1.Size = New System.Drawing.Size(36, 20)
-        Me.LinkLabel1.TabIndex = 21
+        Me.LinkLabel1.TabIndex = 22
         Me.LinkLabel1.TabStop = True
         Me.LinkLabel1.Text = "Info"
         '
