@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The launcher's pages and info windows, opened and left through their own buttons and links.
 ''' </summary>

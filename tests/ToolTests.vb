@@ -1,5 +1,3 @@
-Imports System.IO
-
 ''' <summary>
 ''' The tool buttons' lookup, with the stand-in tool of stubs/ laid in a fresh folder made the
 ''' current folder: on Mono the Program Files folder is "", so the launcher looks there, and in

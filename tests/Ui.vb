@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Drives the launcher's real forms. Each test runs on a thread of its own, the launcher's one UI
 ''' thread: the forms' default instances belong to the thread that made them, so every test starts
