@@ -12,8 +12,10 @@ Public Class Backup
     Private Sub BtMacrium_Click(sender As Object, e As EventArgs) Handles BtMacrium.Click
         Try
             Dim Link As String = "Macrium\Reflect\Reflect.exe"
-            Dim Drive64 As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), Link)
-            Dim Drive32 As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) & " (x86)", Link)
+            ' ProgramW6432 names the 64-bit Program Files folder even to a 32-bit process, to which
+            ' ProgramFiles gives the x86 one; it is unset on 32-bit Windows.
+            Dim Drive64 As String = IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), Link)
+            Dim Drive32 As String = IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) & " (x86)", Link)
 
             If (IO.File.Exists(Drive64)) Then
                 Process.Start(Drive64)

@@ -4,10 +4,12 @@ Public Class Defrag
         Try
 
             Dim progName As String = "Defraggler\Defraggler64.exe"
-            Dim pathToProg As String = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), progName)
+            ' ProgramW6432 names the 64-bit Program Files folder even to a 32-bit process, to which
+            ' ProgramFiles gives the x86 one; it is unset on 32-bit Windows.
+            Dim pathToProg As String = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), progName)
             ' Appends " (x86)" to the Program Files path, e.g. C:\Program Files becomes C:\Program
             ' Files (x86)\Defraggler\Defraggler64.exe.
-            Dim pathToProg86 As String = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) + " (x86)", progName)
+            Dim pathToProg86 As String = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) + " (x86)", progName)
 
             ' The first path is tried before the (x86) one; the message shows only when neither
             ' file exists.

@@ -17,13 +17,12 @@ Public Class MoreUtilities
     Private Sub Speccy_Click(sender As Object, e As EventArgs) Handles BtSpeccy.Click
         Dim FullProgName As String
         Dim Check As Boolean = False
-        ' Only the operating system's bitness is tested here, not the process's. The folders
-        ' actually searched also depend on which ProgramFiles folder the running build sees.
+        ' Only the operating system's bitness is tested here, not the process's.
         If Environment.Is64BitOperatingSystem Then
-            ' ProgramFiles is resolved for the bitness of this process. Running as 32-bit on
-            ' 64-bit Windows, it returns the x86 folder, so this first check looks there and not
-            ' in the 64-bit folder.
-            FullProgName = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), "Speccy\Speccy64.exe")
+            ' ProgramFiles is resolved for the bitness of this process: running as 32-bit on
+            ' 64-bit Windows, it returns the x86 folder. ProgramW6432 names the 64-bit folder to
+            ' both kinds of process, so this first check looks there.
+            FullProgName = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), "Speccy\Speccy64.exe")
             ' CHECK program files for 64 bit OS
             If System.IO.File.Exists(FullProgName) Then
                 Check = True
@@ -65,7 +64,7 @@ Public Class MoreUtilities
         Dim Check As Boolean = False
         If Environment.Is64BitOperatingSystem Then
             ' The same file name, procexp64.exe, is used in all three branches.
-            FullProgName = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), "AZFL+\ProcessExplorer\procexp64.exe")
+            FullProgName = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), "AZFL+\ProcessExplorer\procexp64.exe")
             ' CHECK program files for 64 bit OS
             If System.IO.File.Exists(FullProgName) Then
                 Check = True
@@ -96,7 +95,7 @@ Public Class MoreUtilities
         Dim FullProgName As String
         Dim Check As Boolean = False
         If Environment.Is64BitOperatingSystem Then
-            FullProgName = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), "AZFL+\autoruns.exe")
+            FullProgName = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), "AZFL+\autoruns.exe")
             ' CHECK program files for 64 bit OS
             If System.IO.File.Exists(FullProgName) Then
                 Check = True
@@ -128,7 +127,7 @@ Public Class MoreUtilities
         Dim Check As Boolean = False
         If Environment.Is64BitOperatingSystem Then
             ' Expected inside the AZFL+ folder, like AutoRuns and the .NET detector.
-            FullProgName = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), "AZFL+\WhatInStartUp.exe")
+            FullProgName = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), "AZFL+\WhatInStartUp.exe")
             ' CHECK program files for 64 bit OS
             If System.IO.File.Exists(FullProgName) Then
                 Check = True
@@ -161,7 +160,7 @@ Public Class MoreUtilities
         If Environment.Is64BitOperatingSystem Then
             ' The line continuation only splits the call; the relative path is identical in all
             ' three branches.
-            FullProgName = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), _
+            FullProgName = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), _
                                                   "AbiWord\bin\AbiWord.exe")
             ' CHECK program files for 64 bit OS
             If System.IO.File.Exists(FullProgName) Then
@@ -193,7 +192,7 @@ Public Class MoreUtilities
         Dim FullProgName As String
         Dim Check As Boolean = False
         If Environment.Is64BitOperatingSystem Then
-            FullProgName = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), _
+            FullProgName = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), _
                                                   "Jarte\Jarte.exe")
             ' CHECK program files for 64 bit OS
             If System.IO.File.Exists(FullProgName) Then
@@ -230,7 +229,7 @@ Public Class MoreUtilities
         Dim FullProgName As String
         Dim Check As Boolean = False
         If Environment.Is64BitOperatingSystem Then
-            FullProgName = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), _
+            FullProgName = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), _
                                                   "Gnumeric\1.12.17\bin\Spreadsheet.exe")
             ' CHECK program files for 64 bit OS
             If System.IO.File.Exists(FullProgName) Then
@@ -266,7 +265,7 @@ Public Class MoreUtilities
         Dim FullProgName As String
         Dim Check As Boolean = False
         If Environment.Is64BitOperatingSystem Then
-            FullProgName = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), _
+            FullProgName = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), _
                                                   "My Lockbox\mylbx.exe")
             ' CHECK program files for 64 bit OS
             If System.IO.File.Exists(FullProgName) Then
@@ -303,7 +302,7 @@ Public Class MoreUtilities
         If Environment.Is64BitOperatingSystem Then
             ' The path has a vendor folder and a product folder; both must match for File.Exists
             ' to succeed.
-            FullProgName = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), _
+            FullProgName = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), _
                                                   "WinMend\Folder Hidden\FolderHidden.exe")
             ' CHECK program files for 64 bit OS
             If System.IO.File.Exists(FullProgName) Then
@@ -338,7 +337,7 @@ Public Class MoreUtilities
         Dim FullProgName As String
         Dim Check As Boolean = False
         If Environment.Is64BitOperatingSystem Then
-            FullProgName = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), _
+            FullProgName = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), _
                                                   "7-Zip\7zFM.exe")
             ' CHECK program files for 64 bit OS
             If System.IO.File.Exists(FullProgName) Then
@@ -374,7 +373,7 @@ Public Class MoreUtilities
         Dim FullProgName As String
         Dim Check As Boolean = False
         If Environment.Is64BitOperatingSystem Then
-            FullProgName = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), _
+            FullProgName = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), _
                                                   "Toolwiz Time Freeze 2017\ToolwizTimeFreeze.exe")
             ' CHECK program files for 64 bit OS
             If System.IO.File.Exists(FullProgName) Then
@@ -412,7 +411,7 @@ Public Class MoreUtilities
         If Environment.Is64BitOperatingSystem Then
             ' Path.Combine keeps the relative part as given because it has no leading backslash or
             ' drive. A leading backslash would make it replace the program folder path.
-            FullProgName = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), "AZFL+\dotnet.exe")
+            FullProgName = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), "AZFL+\dotnet.exe")
             ' CHECK program files for 64 bit OS
             If System.IO.File.Exists(FullProgName) Then
                 Check = True

@@ -14,10 +14,12 @@ Public Class PerformDaily
 
 
             Dim ccleaner As String = "CCleaner\CCleaner.exe"
-            Dim ccleanerProgramFiles = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), ccleaner)
+            ' ProgramW6432 names the 64-bit Program Files folder even to a 32-bit process, to which
+            ' ProgramFiles gives the x86 one; it is unset on 32-bit Windows.
+            Dim ccleanerProgramFiles = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), ccleaner)
             ' The x86 path is the ProgramFiles path with " (x86)" appended, so C:\Program Files
             ' becomes C:\Program Files (x86); it is not a separate system lookup.
-            Dim ccleanerProgramFilesx86 = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) & " (x86)", ccleaner)
+            Dim ccleanerProgramFilesx86 = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) & " (x86)", ccleaner)
 
             ' Check "Program Files" first
             If File.Exists(ccleanerProgramFiles) Then
@@ -53,8 +55,8 @@ Public Class PerformDaily
             ' The scanner is looked for in an AZFL+ folder under Program Files, not in a folder of
             ' its own.
             Dim zemana As String = "AZFL+\Zemana.AntiMalware.Portable.exe"
-            Dim zemanaProgramFiles = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), zemana)
-            Dim zemanaProgramFilesx86 = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) & " (x86)", zemana)
+            Dim zemanaProgramFiles = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), zemana)
+            Dim zemanaProgramFilesx86 = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) & " (x86)", zemana)
 
             ' Check "Program Files" first
             If File.Exists(zemanaProgramFiles) Then

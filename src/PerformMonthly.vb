@@ -13,10 +13,12 @@ Public Class PerformMonthly
 
         Try
             Dim SubPath As String = "Defraggler\Defraggler64.exe"
-            Dim Path1 As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), SubPath)
+            ' ProgramW6432 names the 64-bit Program Files folder even to a 32-bit process, to which
+            ' ProgramFiles gives the x86 one; it is unset on 32-bit Windows.
+            Dim Path1 As String = IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), SubPath)
             ' On a path like "C:\Program Files", appending " (x86)" gives "C:\Program Files
             ' (x86)", the folder where 32-bit programs install on 64-bit Windows.
-            Dim Path2 As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) & " (x86)", SubPath)
+            Dim Path2 As String = IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) & " (x86)", SubPath)
 
             ' Path1 is checked first, so a copy under the plain Program Files folder wins when
             ' both exist. File.Exists returns False rather than throwing, so a missing tool
@@ -41,8 +43,8 @@ Public Class PerformMonthly
             ' Same two-folder lookup as the Defraggler button; only the subpath and messages
             ' differ.
             Dim SubPath As String = "Secunia\PSI\psi.exe"
-            Dim Path1 As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), SubPath)
-            Dim Path2 As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) & " (x86)", SubPath)
+            Dim Path1 As String = IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), SubPath)
+            Dim Path2 As String = IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) & " (x86)", SubPath)
 
             If IO.File.Exists(Path1) Then
                 Process.Start(Path1)
@@ -67,8 +69,8 @@ Public Class PerformMonthly
             ' Same two-folder lookup as the Defraggler button; only the subpath and messages
             ' differ.
             Dim SubPath As String = "SpywareBlaster\spywareblaster.exe"
-            Dim Path1 As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), SubPath)
-            Dim Path2 As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) & " (x86)", SubPath)
+            Dim Path1 As String = IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), SubPath)
+            Dim Path2 As String = IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) & " (x86)", SubPath)
 
             If IO.File.Exists(Path1) Then
                 Process.Start(Path1)

@@ -18,10 +18,12 @@ Public Class PerformWeekly
             Dim PathXP As String
             Dim PathWIN7 As String
 
-            PathXP = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), programPath)
+            ' ProgramW6432 names the 64-bit Program Files folder even to a 32-bit process, to which
+            ' ProgramFiles gives the x86 one; it is unset on 32-bit Windows.
+            PathXP = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), programPath)
             ' With Program Files at "C:\Program Files", this candidate becomes "C:\Program Files
             ' (x86)\Malwarebytes\Anti-Malware\mbam.exe".
-            PathWIN7 = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) + " (x86)", programPath)
+            PathWIN7 = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) + " (x86)", programPath)
 
             '' Run MBAM using specific functions.
             If File.Exists(PathXP) Then
@@ -50,8 +52,8 @@ Public Class PerformWeekly
             Dim PathXP As String
             Dim PathWIN7 As String
 
-            PathXP = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), programPath)
-            PathWIN7 = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) + " (x86)", programPath)
+            PathXP = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), programPath)
+            PathWIN7 = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) + " (x86)", programPath)
 
             '' Run SUPER using specific functions.
             If File.Exists(PathXP) Then
@@ -77,8 +79,8 @@ Public Class PerformWeekly
             Dim PathXP As String
             Dim PathWIN7 As String
 
-            PathXP = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), programPath)
-            PathWIN7 = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) + " (x86)", programPath)
+            PathXP = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), programPath)
+            PathWIN7 = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) + " (x86)", programPath)
 
             '' Run MBAR using specific functions.
             If File.Exists(PathXP) Then

@@ -10,10 +10,12 @@ Public Class RegistryDefrag
             Dim relativePath As String = "WinMend\Registry Defrag\RegistryDefrag.exe"
 
             ' Try Program Files first
-            Dim programPath1 As String = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), relativePath)
+            ' ProgramW6432 names the 64-bit Program Files folder even to a 32-bit process, to which
+            ' ProgramFiles gives the x86 one; it is unset on 32-bit Windows.
+            Dim programPath1 As String = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), relativePath)
 
             ' Try Program Files (x86)
-            Dim programPath2 As String = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) & " (x86)", relativePath)
+            Dim programPath2 As String = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) & " (x86)", relativePath)
 
             ' Program Files is checked first, so if both copies exist, that one runs.
             If System.IO.File.Exists(programPath1) Then
@@ -39,10 +41,10 @@ Public Class RegistryDefrag
             Dim relativePath As String = "Tweaking.com\Registry Compressor\RegistryCompressor.exe"
 
             ' Try Program Files first
-            Dim programPath1 As String = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), relativePath)
+            Dim programPath1 As String = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), relativePath)
 
             ' Try Program Files (x86)
-            Dim programPath2 As String = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) & " (x86)", relativePath)
+            Dim programPath2 As String = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) & " (x86)", relativePath)
 
             If System.IO.File.Exists(programPath1) Then
                 System.Diagnostics.Process.Start(programPath1)

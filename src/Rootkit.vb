@@ -18,10 +18,12 @@ Public Class Rootkit
             ' Keep this path relative. A leading backslash would make Path.Combine return it alone
             ' and drop the Program Files folder.
             Dim Link As String = "AZFL+\mbar.exe"
-            Dim Drive64 As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), Link)
+            ' ProgramW6432 names the 64-bit Program Files folder even to a 32-bit process, to which
+            ' ProgramFiles gives the x86 one; it is unset on 32-bit Windows.
+            Dim Drive64 As String = IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), Link)
             ' The suffix is appended to the folder text, so "C:\Program Files" becomes "C:\Program
             ' Files (x86)".
-            Dim Drive32 As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) & " (x86)", Link)
+            Dim Drive32 As String = IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) & " (x86)", Link)
 
             If (IO.File.Exists(Drive64)) Then
                 Process.Start(Drive64)
@@ -40,8 +42,8 @@ Public Class Rootkit
     Private Sub BtTDSSKiller_Click(sender As Object, e As EventArgs) Handles BtTDSSKiller.Click
         Try
             Dim Link As String = "AZFL+\TDSSKiller.exe"
-            Dim Drive64 As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), Link)
-            Dim Drive32 As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) & " (x86)", Link)
+            Dim Drive64 As String = IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), Link)
+            Dim Drive32 As String = IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) & " (x86)", Link)
 
             If (IO.File.Exists(Drive64)) Then
                 Process.Start(Drive64)

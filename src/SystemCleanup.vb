@@ -14,8 +14,10 @@ Public Class SystemCleanup
         Try
             ' CCleaner is looked up in its own folder, not under AZFL+.
             Dim Link As String = "CCleaner\CCleaner.exe"
-            Dim Drive64 As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), Link)
-            Dim Drive32 As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) & " (x86)", Link)
+            ' ProgramW6432 names the 64-bit Program Files folder even to a 32-bit process, to which
+            ' ProgramFiles gives the x86 one; it is unset on 32-bit Windows.
+            Dim Drive64 As String = IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), Link)
+            Dim Drive32 As String = IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) & " (x86)", Link)
 
             If (IO.File.Exists(Drive64)) Then
                 Process.Start(Drive64)
@@ -34,8 +36,8 @@ Public Class SystemCleanup
     Private Sub BtDecrapifier_Click(sender As Object, e As EventArgs) Handles BtDecrapifier.Click
         Try
             Dim Link As String = "AZFL+\pc-decrapifier.exe"
-            Dim Drive64 As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), Link)
-            Dim Drive32 As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) & " (x86)", Link)
+            Dim Drive64 As String = IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), Link)
+            Dim Drive32 As String = IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) & " (x86)", Link)
 
             If (IO.File.Exists(Drive64)) Then
                 Process.Start(Drive64)
@@ -53,8 +55,8 @@ Public Class SystemCleanup
         Try
             ' Nested relative path. Path.Combine keeps its inner separators as written.
             Dim Link As String = "Wise\Wise Disk Cleaner\WiseDiskCleaner.exe"
-            Dim Drive64 As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), Link)
-            Dim Drive32 As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) & " (x86)", Link)
+            Dim Drive64 As String = IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), Link)
+            Dim Drive32 As String = IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) & " (x86)", Link)
 
             If (IO.File.Exists(Drive64)) Then
                 Process.Start(Drive64)

@@ -9,8 +9,10 @@ Public Class Uninstall
         Try
 
             Dim appName As String = "VS Revo Group\Revo Uninstaller\Revounin.exe"
-            Dim p64path = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), appName)
-            Dim p32path = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) + " (x86)", appName)
+            ' ProgramW6432 names the 64-bit Program Files folder even to a 32-bit process, to which
+            ' ProgramFiles gives the x86 one; it is unset on 32-bit Windows.
+            Dim p64path = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), appName)
+            Dim p32path = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) + " (x86)", appName)
 
             If File.Exists(p64path) = True Then
                 Process.Start(p64path)
@@ -46,8 +48,8 @@ Public Class Uninstall
             ' The file is looked up in an AZFL+ folder, checking the two folders in the same order
             ' as for Revo Uninstaller.
             Dim appName As String = "AZFL+\geek.exe"
-            Dim p64path = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), appName)
-            Dim p32path = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) + " (x86)", appName)
+            Dim p64path = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), appName)
+            Dim p32path = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) + " (x86)", appName)
 
             If File.Exists(p64path) = True Then
                 Process.Start(p64path)

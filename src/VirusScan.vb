@@ -13,11 +13,13 @@ Public Class VirusScan
             "Sophos\Sophos Virus Removal Tool\SVRTgui.exe"
         }
 
-            Dim path1 As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), possiblePaths(0))
+            ' ProgramW6432 names the 64-bit Program Files folder even to a 32-bit process, to which
+            ' ProgramFiles gives the x86 one; it is unset on 32-bit Windows.
+            Dim path1 As String = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), possiblePaths(0))
             ' Appending " (x86)" turns a Program Files path such as "C:\Program Files" into
             ' "C:\Program Files (x86)", so both install folders are tried; path1 wins when both
             ' hold the file.
-            Dim path2 As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) & " (x86)", possiblePaths(0))
+            Dim path2 As String = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) & " (x86)", possiblePaths(0))
             If File.Exists(path1) Then
                 Process.Start(path1)
             ElseIf File.Exists(path2) Then
@@ -46,9 +48,9 @@ Public Class VirusScan
                 "AZFL+\NPE.exe"
             }
 
-            Dim path1 As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), possiblePaths(0))
+            Dim path1 As String = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), possiblePaths(0))
             ' Same two-folder lookup as the Sophos button; keep the two in step.
-            Dim path2 As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) & " (x86)", possiblePaths(0))
+            Dim path2 As String = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) & " (x86)", possiblePaths(0))
             If File.Exists(path1) Then
                 Process.Start(path1)
             ElseIf File.Exists(path2) Then

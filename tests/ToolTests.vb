@@ -16,25 +16,26 @@ Public Class ToolTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Environment.CurrentDirectory = before
+        Environment.SetEnvironmentVariable("ProgramW6432", Nothing)
         Directory.Delete(folder, True)
     End Sub
 
     ''' <summary>Lays the stand-in at a path written as the launcher writes it, with stubs/lay-tool.</summary>
-    Private Sub Lay(toolPath As String)
+    Private Sub Lay(toolPath As String, Optional under As String = Nothing)
         Dim stubs = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
         Do Until File.Exists(Path.Combine(stubs.FullName, "stubs", "lay-tool"))
             stubs = stubs.Parent
         Loop
         Dim lay = Process.Start(New ProcessStartInfo("sh") With {
             .UseShellExecute = False,
-            .Arguments = String.Format("""{0}"" ""{1}"" ""{2}""", Path.Combine(stubs.FullName, "stubs", "lay-tool"), folder, toolPath.Replace("\", "\\"))})
+            .Arguments = String.Format("""{0}"" ""{1}"" ""{2}""", Path.Combine(stubs.FullName, "stubs", "lay-tool"), If(under, folder), toolPath.Replace("\", "\\"))})
         lay.WaitForExit()
         Assert.Equal(0, lay.ExitCode)
     End Sub
 
     ''' <summary>The path that the stand-in laid at toolPath is started as.</summary>
-    Private Function Runs(toolPath As String) As String
-        Return Path.Combine(folder, toolPath.Replace("\", "/"))
+    Private Function Runs(toolPath As String, Optional under As String = Nothing) As String
+        Return Path.Combine(If(under, folder), toolPath.Replace("\", "/"))
     End Function
 
     ''' <summary>The paths the stand-in was started as, waiting until there are as many as expected.</summary>
@@ -48,8 +49,17 @@ Public Class ToolTests
         Loop
     End Function
 
-    <Fact>
-    Public Sub EveryToolButtonStartsItsTool()
+    ''' <summary>
+    ''' Every tool button, with its tool in Program Files; with inNativeFolder, as a 32-bit process on
+    ''' 64-bit Windows sees it: ProgramW6432 names the 64-bit folder, which holds the tool, and
+    ''' ProgramFiles (here the current folder) names the x86 one.
+    ''' </summary>
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub EveryToolButtonStartsItsTool(inNativeFolder As Boolean)
+        Dim programFiles = If(inNativeFolder, Path.Combine(folder, "Program Files"), folder)
+        If inNativeFolder Then Directory.CreateDirectory(programFiles) : Environment.SetEnvironmentVariable("ProgramW6432", programFiles)
         Dim rows = {
             ("Security", "BtSpywareBlaster", "SpywareBlaster\spywareblaster.exe"), ("Security", "BtUpdateSoftware", "Secunia\PSI\psi.exe"),
             ("MalwareScans", "BtMalwarebytes", "Malwarebytes\Anti-Malware\mbam.exe"),
@@ -76,13 +86,13 @@ Public Class ToolTests
             ("PerformMonthly", "BtDefrag", "Defraggler\Defraggler64.exe"), ("PerformMonthly", "BtUpdate", "Secunia\PSI\psi.exe"),
             ("PerformMonthly", "SpywareBlaster", "SpywareBlaster\spywareblaster.exe")}
         For Each row In rows
-            Lay(row.Item3)
+            Lay(row.Item3, programFiles)
         Next
         Run(Sub()
                 For i = 0 To rows.Length - 1
                     Dim row = rows(i)
                     Assert.Empty(Click(Shown(row.Item1), row.Item2))
-                    Assert.Equal(Runs(row.Item3), Started(i + 1).ElementAtOrDefault(i))
+                    Assert.Equal(Runs(row.Item3, programFiles), Started(i + 1).ElementAtOrDefault(i))
                 Next
             End Sub)
     End Sub
