@@ -27,8 +27,8 @@ Public Class Uninstall
 
         Catch ex As Exception
             ' A failure to start lands here rather than in the Else branch. It shows this warning
-            ' with the exclamation icon (48).
-            MsgBox("Program is either not installed or is installed in the wrong location." & vbCrLf & "View the 'Program List' page for program information and download.", 48, "AZFL+ cannot find Revo Uninstaller")
+            ' with the exclamation icon.
+            MsgBox("Program is either not installed or is installed in the wrong location." & vbCrLf & "View the 'Program List' page for program information and download.", MsgBoxStyle.Exclamation, "AZFL+ cannot find Revo Uninstaller")
 
         End Try
 
@@ -63,7 +63,7 @@ Public Class Uninstall
             End If
 
         Catch ex As Exception
-            MsgBox("Program is either not installed or is installed in the wrong location." & vbCrLf & "View the 'Program List' page for program information and download.", 48, "AZFL+ cannot find Geek Uninstaller")
+            MsgBox("Program is either not installed or is installed in the wrong location." & vbCrLf & "View the 'Program List' page for program information and download.", MsgBoxStyle.Exclamation, "AZFL+ cannot find Geek Uninstaller")
 
         End Try
 
