@@ -9,17 +9,15 @@ Public Class VirusScan
 
     Private Sub BtSophos_Click(sender As Object, e As EventArgs) Handles BtSophos.Click
         Try
-            Dim possiblePaths As String() = {
-            "Sophos\Sophos Virus Removal Tool\SVRTgui.exe"
-        }
+            Dim programPath As String = "Sophos\Sophos Virus Removal Tool\SVRTgui.exe"
 
             ' ProgramW6432 names the 64-bit Program Files folder even to a 32-bit process, to which
             ' ProgramFiles gives the x86 one; it is unset on 32-bit Windows.
-            Dim path1 As String = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), possiblePaths(0))
+            Dim path1 As String = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), programPath)
             ' Appending " (x86)" turns a Program Files path such as "C:\Program Files" into
             ' "C:\Program Files (x86)", so both install folders are tried; path1 wins when both
             ' hold the file.
-            Dim path2 As String = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) & " (x86)", possiblePaths(0))
+            Dim path2 As String = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) & " (x86)", programPath)
             If File.Exists(path1) Then
                 Process.Start(path1)
             ElseIf File.Exists(path2) Then
@@ -44,13 +42,11 @@ Public Class VirusScan
         Try
             ' Norton Power Eraser is looked for in the launcher's own AZFL+ folder, not a vendor
             ' folder.
-            Dim possiblePaths As String() = {
-                "AZFL+\NPE.exe"
-            }
+            Dim programPath As String = "AZFL+\NPE.exe"
 
-            Dim path1 As String = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), possiblePaths(0))
+            Dim path1 As String = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), programPath)
             ' Same two-folder lookup as the Sophos button; keep the two in step.
-            Dim path2 As String = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) & " (x86)", possiblePaths(0))
+            Dim path2 As String = Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) & " (x86)", programPath)
             If File.Exists(path1) Then
                 Process.Start(path1)
             ElseIf File.Exists(path2) Then
