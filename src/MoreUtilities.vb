@@ -119,10 +119,7 @@ Public Class MoreUtilities
             MsgBox("Program is either not installed or is installed in the wrong location." & vbCrLf & "View the 'Program List' page for program information and download.", MsgBoxStyle.Exclamation, "AZFL+ cannot find AutoRuns")
         End If
     End Sub
-    ''' <summary>
-    ''' The Handles clause, not the method name, ties this handler to BtWhatInStartup.
-    ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles BtWhatInStartup.Click
+    Private Sub BtWhatInStartup_Click(sender As Object, e As EventArgs) Handles BtWhatInStartup.Click
         Dim FullProgName As String
         Dim Check As Boolean = False
         If Environment.Is64BitOperatingSystem Then
@@ -293,10 +290,7 @@ Public Class MoreUtilities
         End If
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause, not the method name, ties this handler to BtWinMend.
-    ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles BtWinMend.Click
+    Private Sub BtWinMend_Click(sender As Object, e As EventArgs) Handles BtWinMend.Click
         Dim FullProgName As String
         Dim Check As Boolean = False
         If Environment.Is64BitOperatingSystem Then

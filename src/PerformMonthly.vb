@@ -1,6 +1,6 @@
 Public Class PerformMonthly
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtMain.Click
+    Private Sub BtMain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtMain.Click
         ' Closes only this form; tools already started keep running as separate processes.
         Close()
     End Sub
@@ -37,7 +37,7 @@ Public Class PerformMonthly
                    "View the 'Program List' page for program information and download.", MsgBoxStyle.Exclamation, "AZFL+ cannot find Defraggler")
         End Try
     End Sub
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtUpdate.Click
+    Private Sub BtUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtUpdate.Click
 
         Try
             ' Same two-folder lookup as the Defraggler button; only the subpath and messages

@@ -6,7 +6,7 @@ Imports System.IO
 ''' </summary>
 Public Class PerformWeekly
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtMain.Click
+    Private Sub BtMain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtMain.Click
         ' Closing this form is the only way back to the main console; no other form is opened
         ' here.
         Me.Close()
