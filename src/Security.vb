@@ -22,16 +22,16 @@ Public Class Security
             Dim programPath As String = "SpywareBlaster\spywareblaster.exe"
             ' ProgramW6432 names the 64-bit Program Files folder even to a 32-bit process, to which
             ' ProgramFiles gives the x86 one; it is unset on 32-bit Windows.
-            Dim PathX86 As String = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), programPath)
+            Dim PathProgramFiles As String = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), programPath)
             ' Appends " (x86)" to the Program Files folder, so "C:\Program Files" gives
             ' "C:\Program Files (x86)\SpywareBlaster\spywareblaster.exe".
-            Dim PathX86_64 As String = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) + " (x86)", programPath)
+            Dim PathProgramFilesX86 As String = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) + " (x86)", programPath)
             ' The plain Program Files path is tried first and the " (x86)" path second. A missing
             ' file only gets the short message below.
-            If IO.File.Exists(PathX86) Then
-                Process.Start(PathX86)
-            ElseIf IO.File.Exists(PathX86_64) Then
-                Process.Start(PathX86_64)
+            If IO.File.Exists(PathProgramFiles) Then
+                Process.Start(PathProgramFiles)
+            ElseIf IO.File.Exists(PathProgramFilesX86) Then
+                Process.Start(PathProgramFilesX86)
             Else : MsgBox("SpywareBlaster not found")
             End If
 
@@ -46,12 +46,12 @@ Public Class Security
         Try
             ' Same lookup order and messages as SpywareBlaster_Click, for the PSI executable.
             Dim programPath As String = "Secunia\PSI\psi.exe"
-            Dim PathX86 As String = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), programPath)
-            Dim PathX86_64 As String = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) + " (x86)", programPath)
-            If IO.File.Exists(PathX86) Then
-                Process.Start(PathX86)
-            ElseIf IO.File.Exists(PathX86_64) Then
-                Process.Start(PathX86_64)
+            Dim PathProgramFiles As String = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)), programPath)
+            Dim PathProgramFilesX86 As String = System.IO.Path.Combine(If(Environment.GetEnvironmentVariable("ProgramW6432"), Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)) + " (x86)", programPath)
+            If IO.File.Exists(PathProgramFiles) Then
+                Process.Start(PathProgramFiles)
+            ElseIf IO.File.Exists(PathProgramFilesX86) Then
+                Process.Start(PathProgramFilesX86)
             Else : MsgBox("PSI Software Inspector not found")
             End If
 
